@@ -1,0 +1,56 @@
+Partial Class fMediaBox
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents picU As System.Windows.Forms.PictureBox
+    Friend WithEvents picT As System.Windows.Forms.PictureBox
+    Friend WithEvents picS As System.Windows.Forms.PictureBox
+    Friend WithEvents picR As System.Windows.Forms.PictureBox
+    Friend WithEvents picQ As System.Windows.Forms.PictureBox
+    Friend WithEvents picP As System.Windows.Forms.PictureBox
+    Friend WithEvents picO As System.Windows.Forms.PictureBox
+    Friend WithEvents picN As System.Windows.Forms.PictureBox
+    Friend WithEvents picM As System.Windows.Forms.PictureBox
+    Friend WithEvents picL As System.Windows.Forms.PictureBox
+    Friend WithEvents picK As System.Windows.Forms.PictureBox
+    Friend WithEvents picJ As System.Windows.Forms.PictureBox
+    Friend WithEvents picI As System.Windows.Forms.PictureBox
+    Friend WithEvents picH As System.Windows.Forms.PictureBox
+    Friend WithEvents picG As System.Windows.Forms.PictureBox
+    Friend WithEvents picF As System.Windows.Forms.PictureBox
+    Friend WithEvents picE As System.Windows.Forms.PictureBox
+    Friend WithEvents picD As System.Windows.Forms.PictureBox
+    Friend WithEvents picC As System.Windows.Forms.PictureBox
+    Friend WithEvents picB As System.Windows.Forms.PictureBox
+    Friend WithEvents picA As System.Windows.Forms.PictureBox
+    Friend WithEvents picHash As System.Windows.Forms.PictureBox
+    Friend WithEvents picZDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picHashDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picADown As System.Windows.Forms.PictureBox
+    Friend WithEvents picBDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picCDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picDDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picEDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picFDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picGDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picHDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picIDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picJDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picKDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picLDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picMDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picNDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picODown As System.Windows.Forms.PictureBox
+    Friend WithEvents picPDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picQDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picRDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picSDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picTDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picUDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picVDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picWDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picXDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picYDown As System.Windows.Forms.PictureBox
+    Friend WithEvents timerTrackInfo As System.Windows.Forms.Timer
+    Friend WithEvents timerTrackTime As System.Windows.Forms.Timer
+    Friend WithEvents ttTrackInfo As System.Windows.Forms.ToolTip
+End Class

@@ -1,0 +1,54 @@
+Partial Public Class fMediaBox
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnlMiniMode As System.Windows.Forms.Panel
+    Friend WithEvents timerScroll As System.Windows.Forms.Timer
+    Friend WithEvents picMinimodeDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picMinimodeUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picCloseMini As System.Windows.Forms.PictureBox
+    Friend WithEvents picSwitchBack As System.Windows.Forms.PictureBox
+    Friend WithEvents picPauseUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picPauseDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picPrevDisabled As System.Windows.Forms.PictureBox
+    Friend WithEvents picNextDisabled As System.Windows.Forms.PictureBox
+    Friend WithEvents picPlaylistUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picPlayUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picStopUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picPrevUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picNextUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picNextDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picPrevDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picStopDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picPlayDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picPlaylistDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picSwitchBackDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picCloseMiniDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picMiniHeader As System.Windows.Forms.PictureBox
+    Friend WithEvents picFooter As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTrackName As System.Windows.Forms.Label
+    Friend WithEvents lblTrackTimeMini As System.Windows.Forms.Label
+    Friend WithEvents lblAlbumName As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVolOn As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlPlayer As System.Windows.Forms.Panel
+    Friend WithEvents lblNormalAlbumName As System.Windows.Forms.Label
+    Friend WithEvents lblNormalTrackName As System.Windows.Forms.Label
+    Friend WithEvents lblNormalTrackTime As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents picProgressPeek As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalPrevDisabled As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalPrevDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalPrevUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalPlayUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalPlayDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalPauseUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalPauseDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalStopUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalStopDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalNextDisabled As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalNextDown As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalNextUp As System.Windows.Forms.PictureBox
+    Friend WithEvents picProgress As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalVol100Off As System.Windows.Forms.PictureBox
+    Friend WithEvents picNormalVol20Off As System.Windows.Forms.PictureBox
+End Class
