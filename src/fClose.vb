@@ -22,8 +22,9 @@ Public Class fClose
     Private Sub picNoOff_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNoOff.MouseUp
         Me.picNoOff.BringToFront()
         Me.m_sResults = "No"
-        ' Hiding keeps the form, so Results stays readable.
-        Me.Hide()
+        ' Closing a modal form keeps it, so Results stays readable. (Under Mono, hiding or
+        ' disposing a modal form leaves the other windows disabled; closing enables them again.)
+        Me.Close()
     End Sub
 
     Private Sub picYesOff_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picYesOff.MouseDown
@@ -33,6 +34,6 @@ Public Class fClose
     Private Sub picYesOff_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picYesOff.MouseUp
         Me.picYesOff.BringToFront()
         Me.m_sResults = "Yes"
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

@@ -1304,7 +1304,7 @@ Partial Public Class fMediaBox
             ' album directory.
             If GetCoverImage(sDir.ToString) <> "" Then
                 ' Image.FromFile keeps the jpg file open for as long as the image is in use.
-                picAlbumCover.Image = Image.FromFile(GetCoverImage(sDir.ToString))
+                picAlbumCover.Image = Image.FromFile(GetCoverImage(sDir.ToString).Replace("\", Path.DirectorySeparatorChar))
             Else
                 ' Index 0 of imgListAlbumCover is the picture shown when the folder has no jpg.
                 picAlbumCover.Image = imgListAlbumCover.Images(0)

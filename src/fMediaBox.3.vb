@@ -201,7 +201,7 @@ Partial Public Class fMediaBox
     ''' Mouse capture stays with the control that took the MouseDown, so this MouseUp fires here
     ''' even though the down image was brought in front of it.
     ''' </summary>
-    Private Sub picNormalPlayUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalPlayUp.MouseUp
+    Private Sub picNormalPlayUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalPlayUp.MouseUp, picPlayUp.MouseUp
 
         ' Play track.
         ' Only if list is not empty!
@@ -212,6 +212,7 @@ Partial Public Class fMediaBox
 
         ' Allocate buttons back again
         picNormalPauseUp.BringToFront()
+        picPauseUp.BringToFront()
 
     End Sub
 
@@ -229,7 +230,7 @@ Partial Public Class fMediaBox
 
     End Sub
 
-    Private Sub picNormalPauseUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalPauseUp.MouseUp
+    Private Sub picNormalPauseUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalPauseUp.MouseUp, picPauseUp.MouseUp
         ' Pause
         ' Only if list is not empty!
         m_iVolumeLevel = mediaPlayerObj.settings.volume
@@ -237,6 +238,7 @@ Partial Public Class fMediaBox
 
         ' After a pause the play image goes on top, so the next click resumes playback.
         picNormalPlayUp.BringToFront()
+        picPlayUp.BringToFront()
 
     End Sub
 
@@ -253,7 +255,7 @@ Partial Public Class fMediaBox
         picNormalStopDown.BringToFront()
     End Sub
 
-    Private Sub picNormalStopUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalStopUp.MouseUp
+    Private Sub picNormalStopUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalStopUp.MouseUp, picStopUp.MouseUp
 
         ' Stop track
         mediaPlayerObj.Ctlcontrols.stop()
@@ -261,7 +263,9 @@ Partial Public Class fMediaBox
         ' Stopping restores the unpressed stop image and puts the play image on top of the pause
         ' image.
         picNormalStopUp.BringToFront()
+        picStopUp.BringToFront()
         picNormalPlayUp.BringToFront()
+        picPlayUp.BringToFront()
 
     End Sub
 
@@ -279,7 +283,7 @@ Partial Public Class fMediaBox
 
     End Sub
 
-    Private Sub picNormalNextUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalNextUp.MouseUp
+    Private Sub picNormalNextUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalNextUp.MouseUp, picNextUp.MouseUp
 
         ' Play next track
         ' When you play the next track via the media player object
@@ -291,6 +295,7 @@ Partial Public Class fMediaBox
             ' m_iCurrentTrackIndex is the index that CurrentItemChange keeps up to date. The next
             ' arrow is only disabled at the last row when shuffle is off.
             picNormalNextUp.BringToFront()
+            picNextUp.BringToFront()
         Else
             ' If at the end of the current playlist, set the next image to the disabled one.
             ' Check to see if mode is not on random, then set the image to disabled.
@@ -298,6 +303,7 @@ Partial Public Class fMediaBox
             ' it is easier to see when you get to the end of the playlist.                
             If Not m_bRandomMode Then
                 picNormalNextDisabled.BringToFront()
+                picNextDisabled.BringToFront()
             End If
         End If
 
@@ -316,7 +322,7 @@ Partial Public Class fMediaBox
 
     End Sub
 
-    Private Sub picNormalPrevUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalPrevUp.MouseUp
+    Private Sub picNormalPrevUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNormalPrevUp.MouseUp, picPrevUp.MouseUp
 
         ' Play previous track
         mediaPlayerObj.Ctlcontrols.previous()
@@ -325,6 +331,7 @@ Partial Public Class fMediaBox
         If m_iCurrentTrackIndex > 0 Then
 
             picNormalPrevUp.BringToFront()
+            picPrevUp.BringToFront()
         Else
             ' If at the start of the current playlist, set the previous image to the disabled one.
             ' Check to see if mode is not on random, then set the image to disabled.
@@ -332,6 +339,7 @@ Partial Public Class fMediaBox
             ' it is easier to see when you get to the start of the playlist.                
             If Not m_bRandomMode Then
                 picNormalPrevDisabled.BringToFront()
+                picPrevDisabled.BringToFront()
             End If
         End If
 
@@ -358,6 +366,25 @@ Partial Public Class fMediaBox
 
         ' After this, Delete and the move buttons act on nothing until a row is selected again.
         lvwPlaylist.SelectedItems.Clear()
+
+    End Sub
+
+
+    ' *****************************************************************
+    ' Procedure   : lvwPlaylist_MouseUp
+    ' Purpose     : Shows the track information of the row under the mouse
+    ' Parameters  :
+    ' Returns     :
+    ' Notes       : SubItems(5) is the playlist's "artist - album" text, with each "&" doubled
+    ' *****************************************************************
+    Private Sub lvwPlaylist_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lvwPlaylist.MouseUp
+
+        Dim lvwItem As ListViewItem = lvwPlaylist.GetItemAt(e.X, e.Y)
+
+        If lvwItem Is Nothing Then Return
+
+        ttTrackInfo.SetToolTip(lvwPlaylist, lvwItem.Text & vbCrLf & lvwItem.SubItems(1).Text & vbCrLf & _
+            lvwItem.SubItems(5).Text.Replace("&&", "&") & vbCrLf & lvwItem.SubItems(2).Text)
 
     End Sub
 
@@ -434,6 +461,70 @@ Partial Public Class fMediaBox
 
         ' Normal screen arrows - if index is last item, then disable nexttrack
         If GetCurrentPlayingTrackIndex(mediaPlayerObj.currentMedia.sourceURL) = lvwPlaylist.Items.Count - 1 Then picNormalNextDisabled.BringToFront()
+    End Sub
+
+    Private Sub picRandomAllOffUp_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles picRandomAllOffUp.MouseEnter
+        picRandomAllOffDown.BringToFront()
+
+    End Sub
+
+    Private Sub picRandomAllOffDown_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picRandomAllOffDown.MouseLeave
+        picRandomAllOffUp.BringToFront()
+
+    End Sub
+
+    Private Sub picRandomAllOnUp_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles picRandomAllOnUp.MouseEnter
+        picRandomAllOnDown.BringToFront()
+
+    End Sub
+
+    Private Sub picRandomAllOnDown_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picRandomAllOnDown.MouseLeave
+        picRandomAllOnUp.BringToFront()
+
+    End Sub
+
+    ''' <summary>
+    ''' Random All adds RANDOM_ALL_TRACKS playable tracks, picked at random from the whole library
+    ''' under gMP3Path, each with its own folder for the cover. Turning it off leaves the playlist.
+    ''' </summary>
+    Private Sub picRandomAllOffDown_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRandomAllOffDown.MouseDown
+
+        Dim lstTracks As New List(Of String)
+        Dim oRandom As New Random
+        Dim sTrack As String
+        Dim iCount As Integer
+        Dim iIndex As Integer
+
+        picRandomAllOnUp.BringToFront()
+        picRandomAllOffUp.Visible = False
+        picRandomAllOnUp.Visible = True
+        picRandomAllOnDown.BringToFront()
+
+        lblRandomTracks.Visible = True
+        lblRandomTracks.BringToFront()
+        lblRandomTracks.Refresh()
+
+        For Each sTrack In Directory.GetFiles(gMP3Path, "*", SearchOption.AllDirectories)
+            If IsFileExtensionOK(Strings.Right(sTrack, 3)) Then lstTracks.Add(sTrack)
+        Next
+
+        For iCount = 1 To Math.Min(RANDOM_ALL_TRACKS, lstTracks.Count)
+            iIndex = oRandom.Next(lstTracks.Count)
+            AddToPlaylist(lstTracks(iIndex), Path.GetDirectoryName(lstTracks(iIndex)))
+            lstTracks.RemoveAt(iIndex)
+        Next
+
+        lblRandomTracks.Visible = False
+
+    End Sub
+
+    Private Sub picRandomAllOnDown_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRandomAllOnDown.MouseDown
+
+        picRandomAllOffUp.BringToFront()
+        picRandomAllOnUp.Visible = False
+        picRandomAllOffUp.Visible = True
+        picRandomAllOffDown.BringToFront()
+
     End Sub
 
     Private Sub picRepeatOffUp_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles picRepeatOffUp.MouseEnter
@@ -599,7 +690,7 @@ Partial Public Class fMediaBox
 
     End Sub
 
-    Private Sub picClose_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picClose.MouseUp
+    Private Sub picClose_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picClose.MouseUp, picCloseMini.MouseUp
 
         Dim frmCloser As fClose
         Dim strResult As String
@@ -609,6 +700,7 @@ Partial Public Class fMediaBox
 
         ' Draw up image
         picClose.BringToFront()
+        picCloseMiniDown.Visible = False
 
         ' Show dialog window
         frmCloser.ShowDialog()
@@ -871,6 +963,31 @@ Partial Public Class fMediaBox
 
     End Sub
 
+    Private Sub picSavePlaylist_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picSavePlaylistDown.MouseUp
+        Dim objPlayListFile As StreamWriter
+        Dim lvwItem As ListViewItem
+
+        With sfdPlaylist
+            .InitialDirectory = mMediaBox.gPlaylistPath
+            .DefaultExt = "*.mpl"
+            .Filter = "Mediabox playlist (*.mpl)|*.mpl"
+        End With
+        ' Display the save file dialog
+        If sfdPlaylist.ShowDialog() = Windows.Forms.DialogResult.OK Then
+
+            objPlayListFile = File.CreateText(sfdPlaylist.FileName)
+
+            ' One "track|cover" line for each row, as the loader reads them back.
+            For Each lvwItem In lvwPlaylist.Items
+                objPlayListFile.WriteLine(lvwItem.SubItems(3).Text & "|" & lvwItem.SubItems(4).Text)
+            Next
+
+            objPlayListFile.Close()
+
+        End If
+
+    End Sub
+
     Private Sub picVideoOffUp_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles picVideoOffUp.MouseEnter
         picVideoOffDown.BringToFront()
 
@@ -969,7 +1086,7 @@ Partial Public Class fMediaBox
     ' Move main form around
     ' ========================================================================
 
-    Private Sub fMediaBox_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fMediaBox_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, pnlMiniMode.MouseDown
         ' Let go! Predict where the mouse is moving and where the window
         ' it moving with regards to the mouse.
         Me.Cursor = Cursors.Hand
@@ -981,7 +1098,7 @@ Partial Public Class fMediaBox
 
     End Sub
 
-    Private Sub fMediaBox_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub fMediaBox_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, pnlMiniMode.MouseMove
         ' Let go! Predict where the mouse is moving and where the window
         ' it moving with regards to the mouse.
         If m_bFormMouseDown Then
@@ -996,7 +1113,7 @@ Partial Public Class fMediaBox
     ' Procedure  : fMediaBox_MouseUp
     ' Purpose    : Stops moving the main form
     '
-    Private Sub fMediaBox_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fMediaBox_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp, pnlMiniMode.MouseUp
         ' Clearing the flag stops MouseMove from shifting the form after the button is released.
         m_bFormMouseDown = False
         Me.Cursor = Cursors.Default
@@ -1083,7 +1200,7 @@ Partial Public Class fMediaBox
         If GetCoverImage(sCoverToAdd) <> "" Then
             ' Image.FromFile keeps the file open for as long as the image is in use. An empty
             ' result from GetCoverImage means there is no cover.
-            picCurrentCover.Image = Image.FromFile(GetCoverImage(sCoverToAdd))
+            picCurrentCover.Image = Image.FromFile(GetCoverImage(sCoverToAdd).Replace("\", Path.DirectorySeparatorChar))
         Else
             ' Image 0 in the image list is the default cover.
             picCurrentCover.Image = imgListAlbumCover.Images(0)
@@ -1108,7 +1225,7 @@ Partial Public Class fMediaBox
         picNextCover.Visible = True
         ' Check if cover image is available
         If GetCoverImage(sCoverToAdd) <> "" Then
-            picNextCover.Image = Image.FromFile(GetCoverImage(sCoverToAdd))
+            picNextCover.Image = Image.FromFile(GetCoverImage(sCoverToAdd).Replace("\", Path.DirectorySeparatorChar))
         Else
             picNextCover.Image = imgListAlbumCover.Images(0)
         End If
@@ -1387,6 +1504,171 @@ Partial Public Class fMediaBox
         RestoreFullMode(sender, e)
     End Sub
 
+
+#End Region
+
+
+#Region "Mini mode"
+
+    ' *****************************************************************
+    ' Procedure   : DoMiniMode
+    ' Purpose     : Turns the window into the mini bar at its saved place
+    ' Parameters  :
+    ' Returns     :
+    ' Notes       : The current track, album and remaining time labels are kept up to date by
+    ' the media player and timer handlers in both modes
+    ' *****************************************************************
+    Private Sub DoMiniMode()
+
+        picMinimodeUp.BringToFront()
+        m_rFullModeBounds = Me.Bounds
+        m_bInMiniMode = True
+
+        pnlMiniMode.Location = New System.Drawing.Point(0, 0)
+        pnlMiniMode.Visible = True
+        pnlMiniMode.BringToFront()
+        If mediaPlayerObj.settings.mute Then picVolOff.BringToFront() Else picVolOn.BringToFront()
+
+        ' The playlist opens below the mini header, in the 7-point font BoldCurrentTrack uses here.
+        ' The panel's width is MINI_MODE_WIDTH as the designer sets it (Mono scales it with the font).
+        lvwPlaylist.Font = New System.Drawing.Font("Tahoma", 7, FontStyle.Regular)
+        lvwPlaylist.SetBounds(0, MINI_MODE_HEIGHT + picMiniHeader.Height, pnlMiniMode.Width, 0)
+        BoldCurrentTrack()
+        SetMiniModeHeader()
+
+        Me.Location = New System.Drawing.Point(m_iMiniX, m_iMiniY)
+
+    End Sub
+
+    ' *****************************************************************
+    ' Procedure   : RestoreFullMode
+    ' Purpose     : Returns from the mini bar to the full window and layout
+    ' Parameters  : Those of an event handler, as the mini panel's double click calls it too
+    ' Returns     :
+    ' Notes       : picDummyPlaylist marks where the playlist stands in full mode
+    ' *****************************************************************
+    Private Sub RestoreFullMode(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlMiniMode.DoubleClick
+
+        m_bInMiniMode = False
+        ' The mini bar comes back where it was dragged to.
+        m_iMiniX = Me.Left
+        m_iMiniY = Me.Top
+
+        pnlMiniMode.Visible = False
+        picSwitchBack.Visible = True
+        picSwitchBack.BringToFront()
+
+        lvwPlaylist.Bounds = picDummyPlaylist.Bounds
+        lvwPlaylist.Font = New System.Drawing.Font("Tahoma", 8, FontStyle.Regular)
+        BoldCurrentTrack()
+
+        Me.Bounds = m_rFullModeBounds
+
+    End Sub
+
+    ' *****************************************************************
+    ' Procedure   : SetNumberOfTracksBeforeScrollMiniMode
+    ' Purpose     : How many rows the open mini playlist shows before it scrolls
+    ' *****************************************************************
+    Private Sub SetNumberOfTracksBeforeScrollMiniMode()
+
+        m_iMiniModeTracksBeforeScroll = m_iMiniModePlaylistHeight \ MINI_MODE_TRACK_HEIGHT
+
+    End Sub
+
+    ' *****************************************************************
+    ' Procedure   : SetMiniModeHeader
+    ' Purpose     : Shows in the mini header how many tracks the playlist holds, and sizes the
+    ' open mini playlist to them, up to the rows it shows before it scrolls
+    ' *****************************************************************
+    Private Sub SetMiniModeHeader()
+
+        picMiniHeader.Text = lvwPlaylist.Items.Count.ToString & " tracks"
+        picMiniHeader.Invalidate()
+
+        lvwPlaylist.Height = Math.Min(lvwPlaylist.Items.Count, m_iMiniModeTracksBeforeScroll) * MINI_MODE_TRACK_HEIGHT
+        picFooter.Top = lvwPlaylist.Bottom
+        pnlMiniMode.Height = picFooter.Bottom
+
+        Me.Size = New System.Drawing.Size(pnlMiniMode.Width, If(m_bMiniPlaylistOpen, pnlMiniMode.Height, MINI_MODE_HEIGHT))
+
+    End Sub
+
+    Private Sub picMiniHeader_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles picMiniHeader.Paint
+
+        e.Graphics.DrawString(picMiniHeader.Text, lblAlbumName.Font, Brushes.White, 4, 2)
+
+    End Sub
+
+    ' *****************************************************************
+    ' Procedure   : CloseMediaBox
+    ' Purpose     : Stops the player and ends the program
+    ' *****************************************************************
+    Private Sub CloseMediaBox()
+
+        mediaPlayerObj.Ctlcontrols.stop()
+        Me.Close()
+
+    End Sub
+
+    ' The mini transport buttons act through the MouseUp handlers of their normal-screen twins.
+    Private Sub picPlayUp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayUp.MouseDown
+        picPlayDown.BringToFront()
+    End Sub
+
+    Private Sub picPauseUp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPauseUp.MouseDown
+        picPauseDown.BringToFront()
+    End Sub
+
+    Private Sub picStopUp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picStopUp.MouseDown
+        picStopDown.BringToFront()
+    End Sub
+
+    Private Sub picNextUp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNextUp.MouseDown
+        picNextDown.BringToFront()
+    End Sub
+
+    Private Sub picPrevUp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPrevUp.MouseDown
+        picPrevDown.BringToFront()
+    End Sub
+
+    Private Sub picPlaylistUp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlaylistUp.MouseDown
+        picPlaylistDown.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the mini playlist below the bar, between its header and footer, or closes it.
+    ''' </summary>
+    Private Sub picPlaylistUp_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlaylistUp.MouseUp
+
+        picPlaylistUp.BringToFront()
+
+        m_bMiniPlaylistOpen = Not m_bMiniPlaylistOpen
+        picMiniHeader.Visible = m_bMiniPlaylistOpen
+        picFooter.Visible = m_bMiniPlaylistOpen
+        lvwPlaylist.BringToFront()
+
+        SetMiniModeHeader()
+
+    End Sub
+
+    ' The Close button of mini mode acts through picClose_MouseUp.
+    Private Sub picCloseMini_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picCloseMini.MouseDown
+        picCloseMiniDown.Visible = True
+        picCloseMiniDown.BringToFront()
+    End Sub
+
+    Private Sub picVolOn_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picVolOn.MouseDown
+        ' Sound off
+        mediaPlayerObj.settings.mute = True
+        picVolOff.BringToFront()
+    End Sub
+
+    Private Sub picVolOff_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picVolOff.MouseDown
+        ' Sound on again
+        mediaPlayerObj.settings.mute = False
+        picVolOn.BringToFront()
+    End Sub
 
 #End Region
 

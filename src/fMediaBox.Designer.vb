@@ -14,6 +14,40 @@ Partial Class fMediaBox
 		End If
 		MyBase.Dispose(disposing)
 	End Sub
+
+	'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
+
+	' The mini bar's height, the mini panel's width and the playlist's top in full mode.
+	Private Const MINI_MODE_HEIGHT As Integer = 40
+	Private Const MINI_MODE_WIDTH As Integer = 388
+	Private Const PLAYLIST_HEIGHT As Integer = 314
+	' The height of one row of the mini playlist, in its 7-point font.
+	Private Const MINI_MODE_TRACK_HEIGHT As Integer = 14
+	' How many tracks Random All adds to the playlist.
+	Private Const RANDOM_ALL_TRACKS As Integer = 25
+
+	Private m_iCurrentTrackIndex As Integer
+	Private m_bRandomMode As Boolean
+	Private m_bInMiniMode As Boolean
+	Private m_bMiniPlaylistOpen As Boolean
+	Private m_bFormMouseDown As Boolean
+	' The player starts at volume 50, and play sets this level again until a pause stores another.
+	Private m_iVolumeLevel As Integer = 50
+	Private m_iMiniX As Integer
+	Private m_iMiniY As Integer
+	Private m_iMiniModePlaylistHeight As Integer
+	Private m_iMiniModeTracksBeforeScroll As Integer
+	' Where the full window was when it went to mini mode.
+	Private m_rFullModeBounds As System.Drawing.Rectangle
+	Private TempX As Integer
+	Private TempY As Integer
+
+	Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+	Friend WithEvents ListView1 As System.Windows.Forms.ListView
+	Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+	Friend WithEvents picNextCover As System.Windows.Forms.PictureBox
+	Friend WithEvents clmArtist As System.Windows.Forms.ColumnHeader
 	Friend WithEvents imglstIcons As System.Windows.Forms.ImageList
 	Friend WithEvents lvwTracks As System.Windows.Forms.ListView
 	Friend WithEvents clm As System.Windows.Forms.ColumnHeader

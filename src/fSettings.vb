@@ -165,7 +165,7 @@ Public Class fSettings
             mMediaBox.saAudioFileTypes = Split(mMediaBox.gAudioFileTypes, "|")
             mMediaBox.saVideoFileTypes = Split(mMediaBox.gVideoFileTypes, "|")
             mMediaBox.saAllFileTypes = Split(mMediaBox.gAudioFileTypes & "|" & mMediaBox.gVideoFileTypes, "|")
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 
@@ -179,7 +179,7 @@ Public Class fSettings
     Private Sub picCancelOff_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picCancelOff.MouseUp
         picCancelOff.BringToFront()
         If CheckPaths() = True Then
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 
