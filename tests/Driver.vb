@@ -158,7 +158,7 @@ Public Module Driver
     Public Sub WriteTrack(ByVal sFile As String, ByVal iSeconds As Integer, Optional ByVal sTitle As String = Nothing,
                           Optional ByVal sArtist As String = "", Optional ByVal sAlbum As String = "")
         Dim lstBytes As New List(Of Byte)
-        For iFrame As Integer = 1 To iSeconds * 44100 \ 1152
+        For iFrame As Integer = 1 To CInt(Math.Ceiling(iSeconds * 44100 / 1152))
             lstBytes.AddRange({&HFF, &HFB, &H90, 0})
             lstBytes.AddRange(New Byte(412) {})
         Next
@@ -206,9 +206,20 @@ Public Module Driver
         Return f.lvwPlaylist.Items.Cast(Of ListViewItem).Single(Function(r) r.Font.Bold).Index
     End Function
 
-    ' The titles down the playlist.
-    Public Function Titles(ByVal f As fMediaBox) As String
-        Return String.Join(",", f.lvwPlaylist.Items.Cast(Of ListViewItem).Select(Function(r) r.SubItems(1).Text))
+    ' The playlist's rows, a line each with its columns.
+    Public Function Rows(ByVal f As fMediaBox) As String()
+        Return f.lvwPlaylist.Items.Cast(Of ListViewItem).Select(
+            Function(r) String.Join("|", r.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))).ToArray()
+    End Function
+
+    ' True when the player's playlist holds the playlist's tracks in the same order.
+    Public Function InStep(ByVal f As fMediaBox) As Boolean
+        Return f.lvwPlaylist.Items.Cast(Of ListViewItem).All(
+            Function(r) f.mediaPlayerObj.currentPlaylist(r.Index).sourceURL = r.SubItems(3).Text)
+    End Function
+
+    Public Function PlayState(ByVal f As fMediaBox) As Microsoft.MediaPlayer.Interop.WMPPlayState
+        Return f.mediaPlayerObj.playState
     End Function
 
 End Module
