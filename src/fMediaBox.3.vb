@@ -375,7 +375,8 @@ Partial Public Class fMediaBox
     ' Purpose     : Shows the track information of the row under the mouse
     ' Parameters  :
     ' Returns     :
-    ' Notes       : SubItems(5) is the playlist's "artist - album" text, with each "&" doubled
+    ' Notes       : SubItems(5) is the playlist's "artist - album" text, with each "&" doubled.
+    ' The tip shows below the row, where it cannot take the second click of a double click.
     ' *****************************************************************
     Private Sub lvwPlaylist_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lvwPlaylist.MouseUp
 
@@ -383,8 +384,8 @@ Partial Public Class fMediaBox
 
         If lvwItem Is Nothing Then Return
 
-        ttTrackInfo.SetToolTip(lvwPlaylist, lvwItem.Text & vbCrLf & lvwItem.SubItems(1).Text & vbCrLf & _
-            lvwItem.SubItems(5).Text.Replace("&&", "&") & vbCrLf & lvwItem.SubItems(2).Text)
+        ttTrackInfo.Show(lvwItem.Text & vbCrLf & lvwItem.SubItems(1).Text & vbCrLf & _
+            lvwItem.SubItems(5).Text.Replace("&&", "&") & vbCrLf & lvwItem.SubItems(2).Text, lvwPlaylist, e.X, lvwItem.Bounds.Bottom, ttTrackInfo.AutoPopDelay)
 
     End Sub
 
@@ -1532,7 +1533,8 @@ Partial Public Class fMediaBox
         ' The playlist opens below the mini header, in the 7-point font BoldCurrentTrack uses here.
         ' The panel's width is MINI_MODE_WIDTH as the designer sets it (Mono scales it with the font).
         lvwPlaylist.Font = New System.Drawing.Font("Tahoma", 7, FontStyle.Regular)
-        lvwPlaylist.SetBounds(0, MINI_MODE_HEIGHT + picMiniHeader.Height, pnlMiniMode.Width, 0)
+        lvwPlaylist.Location = New System.Drawing.Point(0, MINI_MODE_HEIGHT + picMiniHeader.Height)
+        lvwPlaylist.Width = pnlMiniMode.Width
         BoldCurrentTrack()
         SetMiniModeHeader()
 

@@ -23,7 +23,7 @@ Partial Class fMediaBox
 	Private Const MINI_MODE_WIDTH As Integer = 388
 	Private Const PLAYLIST_HEIGHT As Integer = 314
 	' The height of one row of the mini playlist, in its 7-point font.
-	Private Const MINI_MODE_TRACK_HEIGHT As Integer = 14
+	Private Const MINI_MODE_TRACK_HEIGHT As Integer = 15
 	' How many tracks Random All adds to the playlist.
 	Private Const RANDOM_ALL_TRACKS As Integer = 25
 

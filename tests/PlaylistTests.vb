@@ -128,8 +128,10 @@ Public Class PlaylistTests
 
         Raise(f.lvwPlaylist, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, oRow.Bounds.X + 5, oRow.Bounds.Y + 2, 0))
 
-        Assert.Equal("Abba" & vbCrLf & oRow.SubItems(1).Text & vbCrLf & "Abba - Gold" & vbCrLf & oRow.SubItems(2).Text,
-                     f.ttTrackInfo.GetToolTip(f.lvwPlaylist))
+        ' The tip window Mono shows, with its text.
+        Dim oTip As Control = GetType(ToolTip).GetField("tooltip_window", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f.ttTrackInfo)
+        Assert.True(oTip.Visible)
+        Assert.Equal("Abba" & vbCrLf & oRow.SubItems(1).Text & vbCrLf & "Abba - Gold" & vbCrLf & oRow.SubItems(2).Text, oTip.Text)
     End Sub
 
 End Class
