@@ -15,6 +15,7 @@ Public Module Driver
     Private ReadOnly m_lstAnswers As New List(Of Timer)
     ' The dialogs answered. Mono's finalizer fails on a dialog that was closed but not disposed.
     Private ReadOnly m_lstAnswered As New List(Of Form)
+    Private ReadOnly m_lstFolders As New List(Of String)
 
     ' Raises a control's event (MouseDown, MouseUp, Click, DoubleClick, KeyDown, ...).
     Public Sub Raise(ByVal oControl As Control, ByVal sEvent As String, Optional ByVal e As EventArgs = Nothing)
@@ -107,6 +108,10 @@ Public Module Driver
             f.Dispose()
         Next
         m_lstAnswered.Clear()
+        For Each sFolder As String In m_lstFolders
+            Directory.Delete(sFolder, True)
+        Next
+        m_lstFolders.Clear()
     End Sub
 
     ' The settings file the program reads at start: here the test assembly's own .config file.
@@ -134,12 +139,20 @@ Public Module Driver
         If oCopy IsNot Nothing Then oCopy.SetValue(oSystem, Nothing)
     End Sub
 
+    ' A new folder, deleted when the test ends.
+    Public Function TempFolder() As String
+        Dim sFolder As String = Path.Combine(Path.GetTempPath(), "mediabox-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(sFolder)
+        m_lstFolders.Add(sFolder)
+        Return sFolder
+    End Function
+
     ' A music folder laid out as <root>\<letter>\<artist>\<album>\tracks, returned with the
     ' trailing "\" the settings give it:
     '   A\Abba\Gold: three tagged tracks of 1, 2 and 2 seconds and a red cover.jpg
     '   A\Aha\Hunting: an untagged track and a video clip; B\Blur\Parklife: one track; #: empty
     Public Function MakeLibrary() As String
-        Dim sRoot As String = Path.Combine(Path.GetTempPath(), "mediabox-" & Guid.NewGuid().ToString("N"))
+        Dim sRoot As String = TempFolder()
         WriteTrack(sRoot & "/A/Abba/Gold/01 Dancing Queen.mp3", 1, "Dancing Queen", "Abba", "Gold")
         WriteTrack(sRoot & "/A/Abba/Gold/02 Waterloo.mp3", 2, "Waterloo", "Abba", "Gold")
         WriteTrack(sRoot & "/A/Abba/Gold/03 SOS.mp3", 2, "SOS", "Abba", "Gold")

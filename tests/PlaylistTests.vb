@@ -86,7 +86,7 @@ Public Class PlaylistTests
     Public Sub ASavedPlaylist_HoldsTrackAndCoverLines_AndLoadsBackToTheSameRows()
         Dim f As fMediaBox = OpenWithAlbum()
         Dim sRows() As String = Rows(f)
-        Dim sFile As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".mpl")
+        Dim sFile As String = Path.Combine(TempFolder(), "gold.mpl")
 
         AnswerDialog(sFile)
         Click(f.picSavePlaylistDown)

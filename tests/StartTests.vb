@@ -1,4 +1,3 @@
-Imports System.IO
 
 Public Class StartTests
     Inherits FormTest
@@ -42,8 +41,7 @@ Public Class StartTests
     <Fact>
     Public Sub Settings_SaveAndClose_WritesThePathsAndTickedTypes()
         Dim sLibrary As String = MakeLibrary()
-        Dim sPlaylists As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(sPlaylists)
+        Dim sPlaylists As String = TempFolder()
         Dim f As fMediaBox = OpenMainWindow(sLibrary)
         WhenShown(Of fSettings)(Sub(s)
                                     ' The "..." button browses for the folder.
