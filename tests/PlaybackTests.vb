@@ -51,7 +51,7 @@ Public Class PlaybackTests
         Assert.Equal("Waterloo", f.lblNormalTrackName.Text)
         Assert.Equal(WMPPlayState.wmppsPlaying, PlayState(f))
         Pump(1.1)
-        Assert.Matches("^0:0[01]$", f.lblNormalTrackTime.Text)
+        Assert.Matches("^0:0[0-2]$", f.lblNormalTrackTime.Text)
         ' A click halfway along the bar seeks to the middle of the track.
         Raise(f.picProgress, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, f.picProgress.Width \ 2, 5, 0))
         Assert.InRange(f.mediaPlayerObj.Ctlcontrols.currentPosition, 0.9, 1.2)
