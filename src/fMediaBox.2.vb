@@ -942,7 +942,7 @@ Partial Public Class fMediaBox
                     sTempSubDirList = Dir(sAlbumPath & sTempAlbumArr(lCount) & "\", FileAttribute.Directory)
 
                     Do While sTempSubDirList <> ""
-                        If (GetAttr(sAlbumPath & sTempAlbumArr(lCount) & "\" & sTempSubDirList) And FileAttribute.Directory) = FileAttribute.Directory Then
+                        If sTempSubDirList <> "." And sTempSubDirList <> ".." And (GetAttr(sAlbumPath & sTempAlbumArr(lCount) & "\" & sTempSubDirList) And FileAttribute.Directory) = FileAttribute.Directory Then
                             subDirNode = rootNode.Nodes.Add(sTempSubDirList)
                             ' Stick the dir path in the tag of the root node so that we can do stuff with it later.
                             subDirNode.Tag = sAlbumPath & sTempAlbumArr(lCount) & "\" & sTempSubDirList
@@ -1078,6 +1078,8 @@ Partial Public Class fMediaBox
 
         'Remove track from the player's playlist.
         mediaPlayerObj.currentPlaylist.removeItem(mediaPlayerObj.currentPlaylist(iTrackToRemoveIndex))
+        ' The rows below the removed one move up, so the current track's index is found again.
+        If mediaPlayerObj.currentMedia IsNot Nothing Then GetCurrentPlayingTrackIndex(mediaPlayerObj.currentMedia.sourceURL)
 
         'If the current track isn't currently playing (e.g. if the playlist is empty or has just paused/stop)
         '    then make sure to start the next track.
@@ -1137,8 +1139,8 @@ Partial Public Class fMediaBox
             End If
 
         Else
-            'Then the track is itself a jpg and return this.
-            GetCoverImage = sCoverPath
+            'Then the track is itself a jpg and return this, while the file is still there.
+            If Dir(sCoverPath) <> "" Then GetCoverImage = sCoverPath
         End If
 
     End Function
@@ -1290,9 +1292,12 @@ Partial Public Class fMediaBox
         'Check if there are sub-dirs.
         On Error GoTo NoSubDirs
         sSubDirs = Dir(sDir & "\", FileAttribute.Directory)
-        ' Only the first entry Dir returns is tested. If it is a folder, this is treated as an
-        ' artist folder and the cover is hidden. VB's And evaluates both sides, so GetAttr runs
-        ' even when Dir returned an empty string.
+        Do While sSubDirs = "." Or sSubDirs = ".."
+            sSubDirs = Dir()
+        Loop
+        ' Only the first entry Dir returns, past "." and "..", is tested. If it is a folder, this
+        ' is treated as an artist folder and the cover is hidden. VB's And evaluates both sides, so
+        ' GetAttr runs even when Dir returned an empty string.
         If sSubDirs <> "" And (GetAttr(sDir & "\" & sSubDirs) And FileAttribute.Directory) = FileAttribute.Directory Then
             'Hide the album cover.
             picAlbumCover.Visible = False

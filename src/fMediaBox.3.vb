@@ -206,8 +206,8 @@ Partial Public Class fMediaBox
         ' Play track.
         ' Only if list is not empty!
         mediaPlayerObj.settings.volume = m_iVolumeLevel
-        ' The volume saved when pausing is applied again before play resumes. It is a 0 to 100
-        ' value. With an empty list only the images change.
+        ' The volume last set by the level buttons or saved when pausing is applied again before
+        ' play resumes. It is a 0 to 100 value. With an empty list only the images change.
         If lvwPlaylist.Items.Count > 0 Then mediaPlayerObj.Ctlcontrols.play()
 
         ' Allocate buttons back again
@@ -456,6 +456,8 @@ Partial Public Class fMediaBox
         ' With shuffle off, the arrows are disabled again at the playlist edges. In the middle of
         ' the list they keep the enabled state set when shuffle was turned on.
         m_bRandomMode = False
+        ' With no track loaded, as after Remove all, there is no position to check.
+        If mediaPlayerObj.currentMedia Is Nothing Then Exit Sub
 
         ' Normal screen arrows - if index is 0, then disable prevtrack
         If GetCurrentPlayingTrackIndex(mediaPlayerObj.currentMedia.sourceURL) = 0 Then picNormalPrevDisabled.BringToFront()
@@ -505,7 +507,8 @@ Partial Public Class fMediaBox
         lblRandomTracks.BringToFront()
         lblRandomTracks.Refresh()
 
-        For Each sTrack In Directory.GetFiles(gMP3Path, "*", SearchOption.AllDirectories)
+        ' A music folder that is not there (a drive not plugged in) gives no tracks.
+        For Each sTrack In If(Directory.Exists(gMP3Path), Directory.GetFiles(gMP3Path, "*", SearchOption.AllDirectories), {})
             If IsFileExtensionOK(Strings.Right(sTrack, 3)) Then lstTracks.Add(sTrack)
         Next
 
@@ -777,8 +780,9 @@ Partial Public Class fMediaBox
 
             MoveListViewItem(False)
 
-            ' Get new current playing index as it will change if move down/move up
+            ' Get new current playing index as it will change if move down/move up, and bold its row
             GetCurrentPlayingTrackIndex(mediaPlayerObj.currentMedia.sourceURL)
+            BoldCurrentTrack()
         End If
 
     End Sub
@@ -806,8 +810,9 @@ Partial Public Class fMediaBox
 
             MoveListViewItem(True)
 
-            ' Get new current playing index as it will change if move down/move up
+            ' Get new current playing index as it will change if move down/move up, and bold its row
             GetCurrentPlayingTrackIndex(mediaPlayerObj.currentMedia.sourceURL)
+            BoldCurrentTrack()
         End If
     End Sub
 
@@ -1061,7 +1066,11 @@ Partial Public Class fMediaBox
 
         ' An empty result means no folder was chosen. A trailing backslash is added before the
         ' path is passed on.
-        If strFolder <> "" Then LoadAlbumList(strFolder & "\")
+        If strFolder <> "" Then
+            LoadAlbumList(strFolder & "\")
+            ' As with the letter buttons, the previous album's tracks are no longer listed.
+            lvwTracks.Items.Clear()
+        End If
     End Sub
 
     Private Sub picAbout_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picAbout.MouseDown
@@ -1257,6 +1266,7 @@ Partial Public Class fMediaBox
 
         ' Set current volume to 20
         mediaPlayerObj.settings.volume = 20
+        m_iVolumeLevel = 20
 
         ' Then bring the 20% on button to the front
         picNormalVol20On.BringToFront()
@@ -1270,6 +1280,7 @@ Partial Public Class fMediaBox
 
         ' Set volume to 20
         mediaPlayerObj.settings.volume = 20
+        m_iVolumeLevel = 20
 
         ' Bring in the off buttons
         picNormalVol40Off.BringToFront()
@@ -1282,7 +1293,8 @@ Partial Public Class fMediaBox
     Private Sub picNormalVol40Off_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picNormalVol40Off.Click
         ' Set volume for the 40% button
 
-        mediaPlayerObj.settings.volume = MINI_MODE_HEIGHT
+        mediaPlayerObj.settings.volume = 40
+        m_iVolumeLevel = 40
         ' Bring into the front the 40% button
         picNormalVol20On.BringToFront()
         picNormalVol40On.BringToFront()
@@ -1291,7 +1303,8 @@ Partial Public Class fMediaBox
 
     Private Sub picNormalVol40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picNormalVol40On.Click
 
-        mediaPlayerObj.settings.volume = MINI_MODE_HEIGHT
+        mediaPlayerObj.settings.volume = 40
+        m_iVolumeLevel = 40
 
         ' Bring in the off buttons
         picNormalVol60Off.BringToFront()
@@ -1304,6 +1317,7 @@ Partial Public Class fMediaBox
 
         'Set volume level to 60
         mediaPlayerObj.settings.volume = 60
+        m_iVolumeLevel = 60
         ' Set previous buttons and 60 to on
         picNormalVol20On.BringToFront()
         picNormalVol40On.BringToFront()
@@ -1315,6 +1329,7 @@ Partial Public Class fMediaBox
 
         ' Set volume level to 60
         mediaPlayerObj.settings.volume = 60
+        m_iVolumeLevel = 60
 
         ' Bring in the off buttons
         picNormalVol80Off.BringToFront()
@@ -1325,6 +1340,7 @@ Partial Public Class fMediaBox
     Private Sub picNormalVol80Off_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picNormalVol80Off.Click
         ' Set volume to 80
         mediaPlayerObj.settings.volume = 80
+        m_iVolumeLevel = 80
 
         ' Bring into the front the 80% button
         picNormalVol20On.BringToFront()
@@ -1336,6 +1352,7 @@ Partial Public Class fMediaBox
     Private Sub picNormalVol80_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picNormalVol80On.Click
         ' Set volume to 80
         mediaPlayerObj.settings.volume = 80
+        m_iVolumeLevel = 80
 
         ' Bring in the off buttons        
         picNormalVol100Off.BringToFront()
@@ -1345,6 +1362,7 @@ Partial Public Class fMediaBox
 
         ' Set volume to max
         mediaPlayerObj.settings.volume = 100
+        m_iVolumeLevel = 100
 
         ' Bring into the front all of the volume buttons
         picNormalVol20On.BringToFront()
@@ -1463,6 +1481,8 @@ Partial Public Class fMediaBox
         ' the peek starting 100 pixels in, a click at e.X 50 on a 400 pixel bar seeks to 150 /
         ' 400, which is 37.5% of the duration.
         iCurPos = picProgressPeek.Left - picProgress.Left + e.X
+        ' With no track loaded, as after Remove all, a click does nothing.
+        If mediaPlayerObj.currentMedia Is Nothing Then Exit Sub
         dPos = mediaPlayerObj.currentMedia.duration
         iWidth = picProgress.Width
         dPosPct = iCurPos / iWidth
@@ -1479,6 +1499,8 @@ Partial Public Class fMediaBox
         ' Clicks here land on the played part, which starts at picProgress.Left, so e.X is already
         ' the bar position.
         iCurPos = e.X
+        ' With no track loaded, as after Remove all, a click does nothing.
+        If mediaPlayerObj.currentMedia Is Nothing Then Exit Sub
         dPos = mediaPlayerObj.currentMedia.duration
         iWidth = picProgress.Width
         dPosPct = iCurPos / iWidth

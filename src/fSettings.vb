@@ -189,7 +189,8 @@ Public Class fSettings
 
         sList = ""
         ' The first box assigns rather than appends, and the last box adds no separator. For
-        ' example, all three ticked gives "mp3|wma|wav".
+        ' example, all three ticked gives "mp3|wma|wav". A separator left at the end, when the last
+        ' box is unticked, is dropped.
         If chkMP3.Checked = True Then
             sList = chkMP3.Text & "|"
         End If
@@ -200,7 +201,7 @@ Public Class fSettings
             sList = sList & chkWAV.Text
         End If
 
-        GetAudioFiles = sList
+        GetAudioFiles = sList.TrimEnd("|"c)
     End Function
 
     Private Function GetVideoFiles() As String
@@ -221,7 +222,7 @@ Public Class fSettings
             sList = sList & chkASF.Text
         End If
 
-        GetVideoFiles = sList
+        GetVideoFiles = sList.TrimEnd("|"c)
     End Function
 
     ''' <summary>

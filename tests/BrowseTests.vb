@@ -21,12 +21,14 @@ Public Class BrowseTests
     Public Sub QuickSearch_BuildsTheTreeFromTheFolderPicked()
         Dim sLibrary As String = MakeLibrary()
         Dim f As fMediaBox = OpenMainWindow(sLibrary)
+        SelectNode(f, "A", "Abba", "Gold")
         AnswerDialog(sLibrary.TrimEnd("\"c) & "/B")
 
         Click(f.picQuickSearch)
 
         Assert.Equal({"Blur"}, Texts(f.treeAlbums.Nodes))
         Assert.Equal({"Parklife"}, Texts(f.treeAlbums.Nodes(0).Nodes))
+        Assert.Empty(f.lvwTracks.Items)
     End Sub
 
     <Fact>

@@ -92,6 +92,9 @@ Public Class PlaybackTests
             Raise(oLevel.Item1, "Click")
             Assert.Equal(oLevel.Item2, f.mediaPlayerObj.settings.volume)
         Next
+        ' Play keeps the level set.
+        Click(f.picNormalPlayUp)
+        Assert.Equal(40, f.mediaPlayerObj.settings.volume)
     End Sub
 
     <Fact>

@@ -49,9 +49,14 @@ Public Class PlaylistTests
         Click(f.picMoveDownDown)
         Assert.Equal({sRows(1), sRows(0), sRows(2)}, Rows(f))
         Assert.True(InStep(f))
+        ' The playing track stays bold where it moves to.
+        Assert.Equal(1, CurrentRow(f))
         Click(f.picMoveUpDown)
         Assert.Equal(sRows, Rows(f))
+        Assert.Equal(0, CurrentRow(f))
 
+        ' Removing the rows around the playing track leaves it current, at its new index.
+        Click(f.picNormalNextUp)
         f.lvwPlaylist.SelectedItems.Clear()
         f.lvwPlaylist.Items(2).Selected = True
         Click(f.picRemoveSelectedDown)
@@ -59,11 +64,20 @@ Public Class PlaylistTests
         Raise(f.lvwPlaylist, "KeyDown", New KeyEventArgs(Keys.Delete))
         Assert.Equal({sRows(1)}, Rows(f))
         Assert.True(InStep(f))
+        Click(f.picNormalPauseUp)
+        Click(f.picNormalPlayUp)
+        Assert.Equal(0, CurrentRow(f))
 
         Click(f.picRemoveAllDown)
         Assert.Empty(Rows(f))
         Assert.Null(f.mediaPlayerObj.currentMedia)
         Assert.False(f.picCurrentCover.Visible)
+        ' With no track left, a click on the progress bar or on shuffle changes nothing else.
+        Raise(f.picProgress, "MouseDown")
+        Raise(f.picProgressPeek, "MouseDown")
+        Raise(f.picRandomOffDown, "MouseDown")
+        Raise(f.picRandomOnDown, "MouseDown")
+        Assert.True(f.picRandomOffUp.Visible)
     End Sub
 
     <Fact>
@@ -98,6 +112,14 @@ Public Class PlaylistTests
         Click(f.picLoadPlaylistDown)
         Assert.Equal(sRows, Rows(f))
         Assert.True(InStep(f))
+
+        ' A cover deleted since the save leaves the default picture.
+        Click(f.picRemoveAllDown)
+        File.Delete(sRows(0).Split("|"c)(4).Replace("\"c, "/"c))
+        AnswerDialog(sFile)
+        Click(f.picLoadPlaylistDown)
+        Assert.Equal(3, f.lvwPlaylist.Items.Count)
+        Assert.Equal(f.imgListAlbumCover.ImageSize, f.picCurrentCover.Image.Size)
     End Sub
 
     <Fact>
@@ -119,6 +141,11 @@ Public Class PlaylistTests
         Raise(f.picRandomAllOnDown, "MouseDown")
         Assert.Equal(6, f.lvwPlaylist.Items.Count)
         Assert.True(f.picRandomAllOffUp.Visible)
+
+        ' A music folder that is not there adds nothing.
+        mMediaBox.gMP3Path = sLibrary & "gone\"
+        Raise(f.picRandomAllOffDown, "MouseDown")
+        Assert.Equal(6, f.lvwPlaylist.Items.Count)
     End Sub
 
     <Fact>

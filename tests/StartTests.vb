@@ -56,9 +56,9 @@ Public Class StartTests
 
         Assert.Equal(sPlaylists & "\", GetSetting("PlaylistPath"))
         Assert.Equal(sPlaylists & "\", mMediaBox.gPlaylistPath)
-        Assert.Equal("mp3|wma|", GetSetting("AudioFileTypes"))
-        Assert.Equal("mpg|mpeg|avi|", GetSetting("VideoFileTypes"))
-        Assert.Equal({"mp3", "wma", "", "mpg", "mpeg", "avi", ""}, mMediaBox.saAllFileTypes)
+        Assert.Equal("mp3|wma", GetSetting("AudioFileTypes"))
+        Assert.Equal("mpg|mpeg|avi", GetSetting("VideoFileTypes"))
+        Assert.Equal({"mp3", "wma", "mpg", "mpeg", "avi"}, mMediaBox.saAllFileTypes)
     End Sub
 
     <Fact>
