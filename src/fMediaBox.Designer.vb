@@ -21,7 +21,7 @@ Partial Class fMediaBox
 	' The mini bar's height, the mini panel's width and the playlist's top in full mode.
 	Private Const MINI_MODE_HEIGHT As Integer = 40
 	Private Const MINI_MODE_WIDTH As Integer = 388
-	Private Const PLAYLIST_HEIGHT As Integer = 314
+	Private Const PLAYLIST_TOP As Integer = 314
 	' The height of one row of the mini playlist, in its 7-point font.
 	Private Const MINI_MODE_TRACK_HEIGHT As Integer = 15
 	' How many tracks Random All adds to the playlist.
@@ -40,8 +40,8 @@ Partial Class fMediaBox
 	Private m_iMiniModeTracksBeforeScroll As Integer
 	' Where the full window was when it went to mini mode.
 	Private m_rFullModeBounds As System.Drawing.Rectangle
-	Private TempX As Integer
-	Private TempY As Integer
+	Private m_iGrabX As Integer
+	Private m_iGrabY As Integer
 
 	Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
 	Friend WithEvents ListView1 As System.Windows.Forms.ListView

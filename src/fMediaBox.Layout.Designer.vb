@@ -2103,7 +2103,7 @@ Partial Public Class fMediaBox
         Me.lvwPlaylist.ForeColor = System.Drawing.Color.White
         Me.lvwPlaylist.FullRowSelect = True
         Me.lvwPlaylist.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.None
-        Me.lvwPlaylist.Location = New System.Drawing.Point(658, PLAYLIST_HEIGHT)
+        Me.lvwPlaylist.Location = New System.Drawing.Point(658, PLAYLIST_TOP)
         Me.lvwPlaylist.Name = "lvwPlaylist"
         Me.lvwPlaylist.Size = New System.Drawing.Size(503, 296)
         Me.lvwPlaylist.TabIndex = 73
@@ -2113,7 +2113,7 @@ Partial Public Class fMediaBox
         'picDummyPlaylist
         '
         Me.picDummyPlaylist.BackColor = System.Drawing.Color.SteelBlue
-        Me.picDummyPlaylist.Location = New System.Drawing.Point(658, PLAYLIST_HEIGHT)
+        Me.picDummyPlaylist.Location = New System.Drawing.Point(658, PLAYLIST_TOP)
         Me.picDummyPlaylist.Name = "picDummyPlaylist"
         Me.picDummyPlaylist.Size = New System.Drawing.Size(503, 296)
         Me.picDummyPlaylist.TabIndex = 281

@@ -1176,14 +1176,14 @@ Partial Public Class fMediaBox
     ''*********************
     ''* Play this track.
     ''*********************
-    Private Function PlayTrack(ByVal sTrackURL As String) As Integer
+    Private Sub PlayTrack(ByVal sTrackURL As String)
 
         mediaPlayerObj.URL = sTrackURL
         mediaPlayerObj.Ctlcontrols.play()
 
         picNormalPauseUp.BringToFront()
 
-    End Function
+    End Sub
 
     ''*********************
     ''* Set the current track to bold in the listview. Start with the mediaplayerobj itself.

@@ -744,12 +744,12 @@ Partial Public Class fMediaBox
 
     Private Sub picSettings_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picSettings.MouseUp
 
-        Dim Settings As New fSettings
+        Dim fSettingsForm As New fSettings
 
         picSettings.BringToFront()
 
         ' Open settings window
-        Settings.ShowDialog()
+        fSettingsForm.ShowDialog()
 
     End Sub
 
@@ -1103,8 +1103,8 @@ Partial Public Class fMediaBox
         ' Only presses on the bare form surface start a drag, because child controls raise their
         ' own MouseDown and not the form's.
         m_bFormMouseDown = True
-        TempX = e.X
-        TempY = e.Y
+        m_iGrabX = e.X
+        m_iGrabY = e.Y
 
     End Sub
 
@@ -1113,10 +1113,10 @@ Partial Public Class fMediaBox
         ' it moving with regards to the mouse.
         If m_bFormMouseDown Then
             ' e.X and e.Y are relative to the form, and the form moves with the mouse, so the grab
-            ' point stays at TempX, TempY. Pressed at (100, 40) and moved to (110, 45), the form
-            ' shifts 10 right and 5 down, and the grab point is back at (100, 40).
-            Me.Left = Me.Left + (e.X - TempX)
-            Me.Top = Me.Top + (e.Y - TempY)
+            ' point stays at m_iGrabX, m_iGrabY. Pressed at (100, 40) and moved to (110, 45), the
+            ' form shifts 10 right and 5 down, and the grab point is back at (100, 40).
+            Me.Left = Me.Left + (e.X - m_iGrabX)
+            Me.Top = Me.Top + (e.Y - m_iGrabY)
         End If
     End Sub
 

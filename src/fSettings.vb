@@ -47,7 +47,7 @@ Public Class fSettings
         Dim xmlNode As XmlNode
 
         ' Get the Mediabox directory
-        sMBPath = mMediaBox.GetSystemDirectory()
+        sMBPath = mMediaBox.GetProgramPath()
 
         xmlDoc = New XmlDocument
         ' Without a resolver, the load fetches no external DTDs or entities.
@@ -138,7 +138,7 @@ Public Class fSettings
     ''' <summary>
     ''' Only this handler sets Results to "Exit". Other closes leave it as it was.
     ''' </summary>
-    Private Sub picExitOff_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picExitOff.MouseUp
+    Private Sub picExitOff_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picExitOff.MouseUp
         picExitOff.BringToFront()
         m_sResults = "Exit"
         Me.Close()
@@ -176,7 +176,7 @@ Public Class fSettings
     ''' <summary>
     ''' Cancel also requires both paths, which keeps the window open until both folders are set.
     ''' </summary>
-    Private Sub picCancelOff_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picCancelOff.MouseUp
+    Private Sub picCancelOff_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picCancelOff.MouseUp
         picCancelOff.BringToFront()
         If CheckPaths() = True Then
             Me.Close()

@@ -34,11 +34,11 @@ Public Module mMediaBox
     ''*********************
     ''* The program's own file path: with ".config" added it names the settings file read at start.
     ''*********************
-    Public Function GetSystemDirectory() As String
+    Public Function GetProgramPath() As String
 
         Dim sConfigFile As String = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
 
-        GetSystemDirectory = Left(sConfigFile, Len(sConfigFile) - Len(".config"))
+        GetProgramPath = Left(sConfigFile, Len(sConfigFile) - Len(".config"))
 
     End Function
 
