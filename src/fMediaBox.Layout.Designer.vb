@@ -933,7 +933,7 @@ Partial Public Class fMediaBox
         Me.picNormalPlayUp.BackgroundImage = CType(resources.GetObject("picNormalPlayUp.BackgroundImage"), System.Drawing.Image)
         Me.picNormalPlayUp.Location = New System.Drawing.Point(243, 63)
         Me.picNormalPlayUp.Name = "picNormalPlayUp"
-        Me.picNormalPlayUp.Size = New System.Drawing.Size(MINI_MODE_HEIGHT, 27)
+        Me.picNormalPlayUp.Size = New System.Drawing.Size(40, 27)
         Me.picNormalPlayUp.TabIndex = 293
         Me.picNormalPlayUp.TabStop = False
         '
@@ -942,7 +942,7 @@ Partial Public Class fMediaBox
         Me.picNormalPlayDown.BackgroundImage = CType(resources.GetObject("picNormalPlayDown.BackgroundImage"), System.Drawing.Image)
         Me.picNormalPlayDown.Location = New System.Drawing.Point(243, 63)
         Me.picNormalPlayDown.Name = "picNormalPlayDown"
-        Me.picNormalPlayDown.Size = New System.Drawing.Size(MINI_MODE_HEIGHT, 27)
+        Me.picNormalPlayDown.Size = New System.Drawing.Size(40, 27)
         Me.picNormalPlayDown.TabIndex = 294
         Me.picNormalPlayDown.TabStop = False
         '
@@ -951,7 +951,7 @@ Partial Public Class fMediaBox
         Me.picNormalPauseUp.BackgroundImage = CType(resources.GetObject("picNormalPauseUp.BackgroundImage"), System.Drawing.Image)
         Me.picNormalPauseUp.Location = New System.Drawing.Point(243, 63)
         Me.picNormalPauseUp.Name = "picNormalPauseUp"
-        Me.picNormalPauseUp.Size = New System.Drawing.Size(MINI_MODE_HEIGHT, 27)
+        Me.picNormalPauseUp.Size = New System.Drawing.Size(40, 27)
         Me.picNormalPauseUp.TabIndex = 295
         Me.picNormalPauseUp.TabStop = False
         '
@@ -960,7 +960,7 @@ Partial Public Class fMediaBox
         Me.picNormalPauseDown.BackgroundImage = CType(resources.GetObject("picNormalPauseDown.BackgroundImage"), System.Drawing.Image)
         Me.picNormalPauseDown.Location = New System.Drawing.Point(243, 63)
         Me.picNormalPauseDown.Name = "picNormalPauseDown"
-        Me.picNormalPauseDown.Size = New System.Drawing.Size(MINI_MODE_HEIGHT, 27)
+        Me.picNormalPauseDown.Size = New System.Drawing.Size(40, 27)
         Me.picNormalPauseDown.TabIndex = 296
         Me.picNormalPauseDown.TabStop = False
         '
@@ -1613,7 +1613,7 @@ Partial Public Class fMediaBox
         Me.lblAlbumName.BackColor = System.Drawing.Color.Transparent
         Me.lblAlbumName.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAlbumName.ForeColor = System.Drawing.Color.White
-        Me.lblAlbumName.Location = New System.Drawing.Point(MINI_MODE_HEIGHT, 7)
+        Me.lblAlbumName.Location = New System.Drawing.Point(40, 7)
         Me.lblAlbumName.Name = "lblAlbumName"
         Me.lblAlbumName.Size = New System.Drawing.Size(269, 12)
         Me.lblAlbumName.TabIndex = 259
@@ -1624,7 +1624,7 @@ Partial Public Class fMediaBox
         Me.lblTrackName.BackColor = System.Drawing.Color.Transparent
         Me.lblTrackName.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTrackName.ForeColor = System.Drawing.Color.White
-        Me.lblTrackName.Location = New System.Drawing.Point(MINI_MODE_HEIGHT, 24)
+        Me.lblTrackName.Location = New System.Drawing.Point(40, 24)
         Me.lblTrackName.Name = "lblTrackName"
         Me.lblTrackName.Size = New System.Drawing.Size(145, 12)
         Me.lblTrackName.TabIndex = 257
