@@ -1271,7 +1271,7 @@ Partial Public Class fMediaBox
 
         ' Add the tracks in the root dir to the listview and add a tag on the properties
         ' so that we can simply add the value to the track when we add it.
-        sTrackName = Dir(sDir.ToString & "\")
+        sTrackName = Dir(sDir & "\")
         Do While sTrackName <> ""
             ' The extension is taken as the last three characters of the name, so "song.mp3" gives
             ' "mp3" while "song.flac" gives "lac". The config entries must be three-character
@@ -1307,9 +1307,9 @@ Partial Public Class fMediaBox
 
             ' Insert the album cover if there is one, then check if there is a jpeg file in the
             ' album directory.
-            If GetCoverImage(sDir.ToString) <> "" Then
+            If GetCoverImage(sDir) <> "" Then
                 ' Image.FromFile keeps the jpg file open for as long as the image is in use.
-                picAlbumCover.Image = Image.FromFile(GetCoverImage(sDir.ToString).Replace("\", Path.DirectorySeparatorChar))
+                picAlbumCover.Image = Image.FromFile(GetCoverImage(sDir).Replace("\", Path.DirectorySeparatorChar))
             Else
                 ' Index 0 of imgListAlbumCover is the picture shown when the folder has no jpg.
                 picAlbumCover.Image = imgListAlbumCover.Images(0)

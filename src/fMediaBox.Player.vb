@@ -31,7 +31,7 @@ Partial Public Class fMediaBox
         If lvwPlaylist.Items.Count = 0 Then Return
 
 
-        ' Task 1. Get current index
+        ' Get current index
         m_iCurrentTrackIndex = GetCurrentPlayingTrackIndex(sTrackToPlay)
 
         ' Go through a list of different tasks required when the track changes
@@ -697,8 +697,6 @@ Partial Public Class fMediaBox
     Private Sub picClose_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picClose.MouseUp, picCloseMini.MouseUp
 
         Dim frmCloser As fClose
-        Dim strResult As String
-
 
         frmCloser = New fClose
 
@@ -710,9 +708,8 @@ Partial Public Class fMediaBox
         frmCloser.ShowDialog()
 
         ' Close the application if the user confirmed
-        strResult = frmCloser.Results
         ' Only the exact string "Yes" closes the application. Any other result leaves it running.
-        If strResult = "Yes" Then CloseMediaBox()
+        If frmCloser.Results = "Yes" Then CloseMediaBox()
 
     End Sub
 
@@ -913,21 +910,17 @@ Partial Public Class fMediaBox
         Dim objPlayListFile As StreamReader
         Dim oPlaylistData As String
         Dim strData() As String
-        Dim strPlaylistPath As String
 
         With ofdPlaylist
             .InitialDirectory = mMediaBox.gPlaylistPath
             .DefaultExt = "*.mpl"
             .Filter = "Mediabox playlist (*.mpl)|*.mpl"
-            .InitialDirectory = mMediaBox.gPlaylistPath
         End With
         ' Display the open file dialog
         If ofdPlaylist.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-            strPlaylistPath = Me.ofdPlaylist.FileName
-
             ' Attempt file reading for a text file
-            objPlayListFile = File.OpenText(strPlaylistPath)
+            objPlayListFile = File.OpenText(ofdPlaylist.FileName)
 
 
             ' Add each line to the tracks listbox
@@ -1175,7 +1168,7 @@ Partial Public Class fMediaBox
         ' Shows the time remaining, not the time elapsed. CInt rounds the position, and the
         ' remainder is floored. With a duration of 245.6 and a position of 100.4, the elapsed time
         ' is 100 and the remaining time is 145, shown as 2:25. Minutes are not padded.
-        iMinutes = CInt(iTotalTime \ 60)
+        iMinutes = iTotalTime \ 60
         ' Get remainder (modulus)
         iSeconds = iTotalTime Mod 60
         sTempSeconds = iSeconds.ToString
@@ -1245,7 +1238,7 @@ Partial Public Class fMediaBox
 #End Region
 
 
-#Region "NICE - Volume setting handling"
+#Region "Volume setting handling"
     ' *****************************************************************
     ' Procedure   : picMinimodeUp_MouseDown
     ' Purpose     : Draws the mini mode button down
@@ -1431,13 +1424,6 @@ Partial Public Class fMediaBox
 
 #End Region
 
-    ' *****************************************************************
-    ' Procedure   : timerProgress_Tick
-    ' Purpose     : Update progress bar
-    ' Parameters  :
-    ' Returns     :
-    ' Notes       :
-    ' *****************************************************************
 #Region "Progress bar management"
 
     ' *****************************************************************
